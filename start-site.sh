@@ -9,6 +9,7 @@ ROOT="$PWD"
 dotnet build src/App.vbproj -nologo -v q -p:OutDir="$ROOT/site/bin/"
 RUN="$(mktemp -d)"
 mkdir -p "$RUN/temp"
+chmod 755 "$RUN"; chmod 777 "$RUN/temp"
 cat > "$RUN/nginx.conf" <<CONF
 worker_processes 1;
 pid $RUN/nginx.pid;
