@@ -7,6 +7,11 @@ PORT="${1:-8080}"
 FCGI_PORT="${FCGI_PORT:-$((PORT + 1000))}"
 ROOT="$PWD"
 dotnet build src/App.vbproj -nologo -v q -p:OutDir="$ROOT/site/bin/"
+# Client libraries the page links (package.json): installed once, then copied into the web root.
+[ -d node_modules ] || npm install --no-audit --no-fund
+mkdir -p site/App_JScript
+cp node_modules/jquery/dist/jquery.min.js site/App_JScript/jquery-1.12.4.min.js
+cp node_modules/ace-builds/src-min-noconflict/ace.js node_modules/ace-builds/src-min-noconflict/mode-powershell.js site/App_JScript/
 RUN="$(mktemp -d)"
 mkdir -p "$RUN/temp"
 chmod 755 "$RUN"; chmod 777 "$RUN/temp"

@@ -11,7 +11,7 @@ SITE_PID=$!
 trap 'kill $SITE_PID 2>/dev/null; wait $SITE_PID 2>/dev/null || true' EXIT
 export SITE_URL="http://127.0.0.1:$PORT"
 for i in $(seq 1 120); do
-    curl -s -o /dev/null "$SITE_URL/admin/systemsettings/Default.aspx" && break
+    curl -sf -o /dev/null "$SITE_URL/admin/systemsettings/Default.aspx" && break
     sleep 1
 done
 dotnet test tests/SystemSettings.Tests --no-build "$@"

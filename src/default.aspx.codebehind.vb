@@ -820,4 +820,265 @@ Partial Public Class admin_systemsettings_default
 
     Protected WithEvents RadScriptBlock1 As Global.Telerik.Web.UI.RadScriptBlock
 
+    Private Const StorePath As String = "~/App_Data/SystemSettings.xml"
+    Private Const LogoFolder As String = "~/images/logos/"
+    Private Const MobileLogoFolder As String = "~/mobile/images/"
+    Private Const DefaultTitleLogo As String = "~/images/logos/default-logo.png"
+    Private Const DefaultDialogLogo As String = "~/images/logos/default-dialog-logo.png"
+    Private Const DefaultMobileLogo As String = "~/mobile/images/default-mobile-logo.png"
+    Private Const PersonalGeneratorValue As String = "-1"
+
+    ''' <summary>Controls with an ID that hold page state rather than a setting of their own.</summary>
+    Private Shared ReadOnly NotSettings As String() = {"HiddenTitleLogoFileName", "TitleLogoChanged", "HiddenDialogLogoFileName",
+        "DialogLogoChanged", "HiddenMobileLogoFileName", "MobileLogoChanged", "HiddenBackgroundFileName", "BackgroundImageChanged",
+        "BrandingImageIndex"}
+
+    ''' <summary>The stored images: the image that shows each one, its file name box and its "changed" box.</summary>
+    Private ReadOnly Property ImageSettings As Tuple(Of HtmlControls.HtmlImage, WebControls.TextBox, WebControls.TextBox)()
+        Get
+            Return {Tuple.Create(PasswordstateLogo, HiddenTitleLogoFileName, TitleLogoChanged),
+                    Tuple.Create(DialogLogo, HiddenDialogLogoFileName, DialogLogoChanged),
+                    Tuple.Create(MobileLogo, HiddenMobileLogoFileName, MobileLogoChanged),
+                    Tuple.Create(LoginScreenBackground, HiddenBackgroundFileName, BackgroundImageChanged)}
+        End Get
+    End Property
+
+    Protected Sub Page_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        If Not IsPostBack Then
+            Dim store As XDocument = LoadStore()
+            FillLists(store)
+            ShowSettings(store)
+        Else
+            ' Mono's CheckBoxList does not take the boxes it posts; the page reads them itself.
+            For Each list As WebControls.CheckBoxList In SettingControls().OfType(Of WebControls.CheckBoxList)()
+                For i As Integer = 0 To list.Items.Count - 1
+                    list.Items(i).Selected = Request.Form(list.UniqueID & IdSeparator & i) IsNot Nothing
+                Next
+            Next
+        End If
+    End Sub
+
+    Protected Sub Page_PreRender(ByVal sender As Object, ByVal e As EventArgs) Handles Me.PreRender
+        ApplyDependentState()
+        ShowImages()
+        ' A password box renders no value of its own; the value attribute keeps what it holds.
+        For Each box As WebControls.TextBox In SettingControls().OfType(Of WebControls.TextBox)()
+            If box.TextMode = WebControls.TextBoxMode.Password Then box.Attributes("value") = box.Text
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Mono's multi-line TextBox writes its text after a line break, where the writer puts its indent
+    ''' tabs; a writer with no tab string keeps the text of a text area as it is.
+    ''' </summary>
+    Protected Overrides Function CreateHtmlTextWriter(ByVal tw As IO.TextWriter) As HtmlTextWriter
+        Return New HtmlTextWriter(tw, "")
+    End Function
+
+#Region "Settings store"
+
+    Private Function LoadStore() As XDocument
+        Return XDocument.Load(Server.MapPath(StorePath))
+    End Function
+
+    Private Shared Function StoredValue(store As XDocument, name As String) As String
+        Dim setting As XElement = store.Root.Elements("Setting").FirstOrDefault(Function(x) CStr(x.Attribute("name")) = name)
+        Return If(setting Is Nothing, Nothing, setting.Value)
+    End Function
+
+    Private Shared Sub StoreValue(store As XDocument, name As String, value As String)
+        Dim setting As XElement = store.Root.Elements("Setting").FirstOrDefault(Function(x) CStr(x.Attribute("name")) = name)
+        If setting Is Nothing Then
+            setting = New XElement("Setting", New XAttribute("name", name))
+            store.Root.Add(setting)
+        End If
+        setting.Value = If(value, "")
+    End Sub
+
+    ''' <summary>Every control that shows a setting, in page order: lists, combos, text boxes, editors and pickers.</summary>
+    Private Function SettingControls() As List(Of Control)
+        Dim found As New List(Of Control)
+        Dim pending As New Stack(Of Control)
+        pending.Push(Form)
+        While pending.Count > 0
+            Dim current As Control = pending.Pop()
+            If current.ID IsNot Nothing AndAlso Array.IndexOf(NotSettings, current.ID) < 0 AndAlso
+                (TypeOf current Is WebControls.ListControl OrElse TypeOf current Is RadComboBox OrElse TypeOf current Is WebControls.TextBox OrElse
+                 TypeOf current Is HtmlControls.HtmlTextArea OrElse TypeOf current Is RadEditor OrElse TypeOf current Is RadColorPicker) Then
+                found.Add(current)
+            End If
+            For i As Integer = current.Controls.Count - 1 To 0 Step -1
+                pending.Push(current.Controls(i))
+            Next
+        End While
+        Return found
+    End Function
+
+    ''' <summary>The value a setting control holds, as the store keeps it (a check box list: "True"/"False" for each box).</summary>
+    Private Shared Function ValueOf(control As Control) As String
+        If TypeOf control Is WebControls.CheckBoxList Then
+            Return String.Join(",", DirectCast(control, WebControls.CheckBoxList).Items.Cast(Of WebControls.ListItem)().Select(Function(i) i.Selected.ToString()))
+        ElseIf TypeOf control Is WebControls.ListControl Then
+            Return DirectCast(control, WebControls.ListControl).SelectedValue
+        ElseIf TypeOf control Is RadComboBox Then
+            Return DirectCast(control, RadComboBox).SelectedValue
+        ElseIf TypeOf control Is WebControls.TextBox Then
+            Return DirectCast(control, WebControls.TextBox).Text
+        ElseIf TypeOf control Is HtmlControls.HtmlTextArea Then
+            Return DirectCast(control, HtmlControls.HtmlTextArea).Value
+        ElseIf TypeOf control Is RadEditor Then
+            Return DirectCast(control, RadEditor).Content
+        Else
+            Dim color As Drawing.Color = DirectCast(control, RadColorPicker).SelectedColor
+            Return If(color.IsEmpty, "", "#" & color.R.ToString("x2") & color.G.ToString("x2") & color.B.ToString("x2"))
+        End If
+    End Function
+
+    Private Shared Sub ShowValue(control As Control, value As String)
+        If TypeOf control Is WebControls.CheckBoxList Then
+            Dim flags As String() = value.Split(","c)
+            Dim items As WebControls.ListItemCollection = DirectCast(control, WebControls.CheckBoxList).Items
+            For i As Integer = 0 To items.Count - 1
+                items(i).Selected = i < flags.Length AndAlso flags(i) = Boolean.TrueString
+            Next
+        ElseIf TypeOf control Is WebControls.ListControl Then
+            Dim list As WebControls.ListControl = DirectCast(control, WebControls.ListControl)
+            list.ClearSelection()
+            Dim item As WebControls.ListItem = list.Items.FindByValue(value)
+            If item IsNot Nothing Then item.Selected = True
+        ElseIf TypeOf control Is RadComboBox Then
+            DirectCast(control, RadComboBox).SelectedValue = value
+        ElseIf TypeOf control Is WebControls.TextBox Then
+            DirectCast(control, WebControls.TextBox).Text = value
+        ElseIf TypeOf control Is HtmlControls.HtmlTextArea Then
+            DirectCast(control, HtmlControls.HtmlTextArea).Value = value
+        ElseIf TypeOf control Is RadEditor Then
+            DirectCast(control, RadEditor).Content = value
+        Else
+            DirectCast(control, RadColorPicker).SelectedColor = If(value = "", Drawing.Color.Empty, Drawing.ColorTranslator.FromHtml(value))
+        End If
+    End Sub
+
+    ''' <summary>Fills the lists that the markup leaves empty: the generator and strength policies, and the locales.</summary>
+    Private Sub FillLists(store As XDocument)
+        FillGenerators(store)
+        For Each policy As XElement In store.Root.Element("PasswordStrengthPolicies").Elements("Policy")
+            PasswordStrengthComboBox.Items.Add(New RadComboBoxItem(policy.Value, CStr(policy.Attribute("id"))))
+        Next
+        For Each culture As Globalization.CultureInfo In Globalization.CultureInfo.GetCultures(Globalization.CultureTypes.SpecificCultures).OrderBy(Function(c) c.DisplayName)
+            LocaleComboBox.Items.Add(New RadComboBoxItem(culture.DisplayName, culture.Name))
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' The generator policies; the Tools menu's list also offers the user's 'Personal' settings unless
+    ''' PreventPersonalGenerator is Yes.
+    ''' </summary>
+    Private Sub FillGenerators(store As XDocument)
+        Dim selected As String = DefaultPasswordGenerator.SelectedValue
+        For Each combo As RadComboBox In {DefaultPasswordGenerator, DefaultPasswordGeneratorToolbar}
+            Dim keep As String = combo.SelectedValue
+            combo.Items.Clear()
+            For Each policy As XElement In store.Root.Element("PasswordGenerators").Elements("Policy")
+                combo.Items.Add(New RadComboBoxItem(policy.Value, CStr(policy.Attribute("id"))))
+            Next
+            If combo Is DefaultPasswordGenerator AndAlso PreventPersonalGenerator.SelectedValue <> Boolean.TrueString Then
+                combo.Items.Insert(0, New RadComboBoxItem("Personal Password Generator Settings", PersonalGeneratorValue))
+            End If
+            combo.SelectedIndex = -1
+            combo.SelectedValue = keep
+        Next
+    End Sub
+
+    ''' <summary>Shows every stored setting; a setting that the store lacks keeps what the markup shows.</summary>
+    Private Sub ShowSettings(store As XDocument)
+        For Each control As Control In SettingControls()
+            Dim value As String = StoredValue(store, control.ID)
+            If value IsNot Nothing Then ShowValue(control, value)
+        Next
+        FillGenerators(store)
+        For Each image In ImageSettings
+            image.Item2.Text = StoredValue(store, image.Item1.ID)
+            image.Item3.Text = ""
+        Next
+        BrandingImageIndex.Text = StoredValue(store, BrandingImageIndex.ID)
+        Session("SelfDestructBackgroundImage") = BrandingImageIndex.Text
+        ShowPalette(BaseColorPalette, BasePalettePreview)
+        ShowPalette(BackgroundColorPalette, BackgroundPalettePreview)
+    End Sub
+
+    Private Sub SaveSettings()
+        Dim store As XDocument = LoadStore()
+        For Each control As Control In SettingControls()
+            StoreValue(store, control.ID, ValueOf(control))
+        Next
+        For Each image In ImageSettings
+            If image.Item3.Text = Boolean.TrueString Then StoreValue(store, image.Item1.ID, image.Item2.Text)
+        Next
+        StoreValue(store, BrandingImageIndex.ID, BrandingImageIndex.Text)
+        store.Save(Server.MapPath(StorePath))
+    End Sub
+
+#End Region
+
+    ''' <summary>What follows a setting's value, as the page's script does it in the browser.</summary>
+    Private Sub ApplyDependentState()
+        MailboxSettings.Style("display") = If(UseMailboxtoSend.SelectedValue = Boolean.TrueString, "", "none")
+        MobileAccessPermissionsDefault.Enabled = MobileAccessEnabled.SelectedValue = Boolean.TrueString
+        Dim blocks As New Dictionary(Of String, HtmlControls.HtmlGenericControl) From {{"T", HP_SetTime}, {"C", HP_Complexity}, {"L", HP_Length}}
+        For Each block In blocks
+            Dim shown As Boolean = HidePasswordsRadioButton.SelectedValue = block.Key
+            block.Value.Style("display") = If(shown, "", "none")
+            For Each validator As WebControls.BaseValidator In Validators.OfType(Of WebControls.BaseValidator)()
+                Dim validated As Control = validator.NamingContainer.FindControl(validator.ControlToValidate)
+                While validated IsNot Nothing AndAlso validated IsNot block.Value
+                    validated = validated.Parent
+                End While
+                If validated IsNot Nothing Then validator.Enabled = shown
+            Next
+        Next
+    End Sub
+
+    ''' <summary>Each image shows the file its box names (a new upload or the stored one), else the default; the background shows none.</summary>
+    Private Sub ShowImages()
+        Dim defaults As String() = {DefaultTitleLogo, DefaultDialogLogo, DefaultMobileLogo, ""}
+        Dim folders As String() = {LogoFolder, LogoFolder, MobileLogoFolder, LogoFolder}
+        Dim images = ImageSettings
+        For i As Integer = 0 To images.Length - 1
+            Dim fileName As String = images(i).Item2.Text
+            images(i).Item1.Src = If(String.IsNullOrEmpty(fileName), defaults(i), folders(i) & fileName)
+            images(i).Item1.Style("display") = If(images(i).Item1.Src = "", "none", "")
+        Next
+    End Sub
+
+    Private Sub ShowPalette(palette As RadComboBox, picker As RadColorPicker)
+        Dim preset As ColorPreset
+        If [Enum].TryParse(palette.SelectedValue, preset) Then picker.Preset = preset
+    End Sub
+
+    ''' <summary>Adds a plain message at the top of the page.</summary>
+    Private Sub ShowMessage(text As String)
+        MainPanel.Controls.AddAt(0, New LiteralControl("<div class=""statusMessage"">" & HttpUtility.HtmlEncode(text) & "</div>"))
+    End Sub
+
+    Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+        If SaveAll() Then ShowMessage("The system settings have been saved.")
+    End Sub
+
+    Protected Sub SaveCloseButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveCloseButton.Click
+        If SaveAll() Then Response.Redirect("~/admin/", False)
+    End Sub
+
+    ''' <summary>Validates the page on the server and, when it is valid, stores every setting and shows them anew.</summary>
+    Private Function SaveAll() As Boolean
+        ApplyDependentState()
+        Validate()
+        ' The summary's message box exists only in the browser; a refusal on the server lists the messages in the page.
+        ValidationSummary1.ShowSummary = Not IsValid
+        If Not IsValid Then Return False
+        SaveSettings()
+        ShowSettings(LoadStore())
+        Return True
+    End Function
+
 End Class

@@ -1,3 +1,5 @@
+<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
+
 Imports Xunit
 
 Public Class PageTests

@@ -1,0 +1,71 @@
+Imports System.IO
+Imports Xunit
+
+''' <summary>Load and save through the served page; each test puts the store back as it found it.</summary>
+<Collection("Store")>
+Public Class SettingsTests
+    Implements IDisposable
+
+    Private Shared ReadOnly StoreFile As String = Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", "..", "site", "App_Data", "SystemSettings.xml")
+    Private ReadOnly _saved As String = File.ReadAllText(StoreFile)
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        File.WriteAllText(StoreFile, _saved)
+    End Sub
+
+    ''' <summary>Gives every empty or zero number box a value that the page's validators take.</summary>
+    Private Shared Function FillRequired(page As PageClient) As PageClient
+        For Each box In page.Document.QuerySelectorAll("#form1 input[type=text]")
+            Dim name As String = box.GetAttribute("name")
+            If name.StartsWith("Hidden") OrElse name.EndsWith("Changed") OrElse name = "BrandingImageIndex" Then Continue For
+            If page.Value(name) = "" OrElse page.Value(name) = "0" Then page.SetValue(name, "5")
+        Next
+        Return page
+    End Function
+
+    <Fact>
+    Public Sub SavedSettingsShowWhenThePageOpensAnew()
+        Dim page As PageClient = FillRequired(New PageClient().Open())
+        page.SetValue("ADSyncAutoAddUsers", "True") _
+            .SetChecked("CreatePLParentAccess", 1) _
+            .SetValue("MobileAuthenticationOption", "19") _
+            .SetValue("InactivityTimeout", "45") _
+            .SetValue("AllowedIPRanges", "10.0.0.1-10.0.0.9" & vbLf & "127.0.0.1") _
+            .SetValue("HiddenUsageTrackingCode", "Write-Host 'tracked'") _
+            .SetValue("ProxyPassword", "s3cret")
+        page.PostBack("SaveButton")
+        Assert.Contains("saved", page.Document.QuerySelector(".statusMessage")?.TextContent)
+
+        Dim fresh As PageClient = New PageClient().Open()
+        Assert.Equal("True", fresh.Value("ADSyncAutoAddUsers"))
+        Assert.Equal({"True"}, fresh.AllValues("CreatePLParentAccess$1"))
+        Assert.Null(fresh.Value("CreatePLParentAccess$0"))
+        Assert.Equal("19", fresh.Value("MobileAuthenticationOption"))
+        Assert.Equal("45", fresh.Value("InactivityTimeout"))
+        Assert.Equal("10.0.0.1-10.0.0.9" & vbLf & "127.0.0.1", fresh.Value("AllowedIPRanges").Replace(vbCr, ""))
+        Assert.Equal("Write-Host 'tracked'", fresh.Value("HiddenUsageTrackingCode"))
+        Assert.Equal("s3cret", fresh.Value("ProxyPassword"))
+    End Sub
+
+    <Fact>
+    Public Sub InvalidValuesAreRefusedAndNothingIsStored()
+        Dim page As PageClient = FillRequired(New PageClient().Open())
+        page.SetValue("InactivityTimeout", "").SetValue("BruteForceAttempts", "abc").SetValue("ADSyncAutoAddUsers", "True")
+        page.PostBack("SaveButton")
+
+        Dim summary As String = page.ById("ValidationSummary1").TextContent
+        Assert.Contains("Inactivity Time Out is a required field", summary)
+        Assert.Null(page.Document.QuerySelector(".statusMessage"))
+        Assert.Equal(_saved, File.ReadAllText(StoreFile))
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndCloseStoresAndLeavesThePage()
+        Dim page As PageClient = FillRequired(New PageClient().Open())
+        page.SetValue("SecurityGroupSyncPause", "3").PostBack("SaveCloseButton")
+        Assert.Equal(Net.HttpStatusCode.Redirect, page.LastResponse.StatusCode)
+        Assert.EndsWith("/admin/", page.LastResponse.Headers.Location.ToString())
+        Assert.Equal("3", New PageClient().Open().Value("SecurityGroupSyncPause"))
+    End Sub
+
+End Class
