@@ -32,7 +32,7 @@ http {
     server {
         listen 127.0.0.1:$PORT;
         root $ROOT/site;
-        location ~* \.(css|js|png|gif|jpg|jpeg|ico|txt|pdf|zip|msi)$ { try_files \$uri =404; }
+        location ~* \.(css|js|png|gif|jpg|jpeg|ico)$ { try_files \$uri =404; }
         location / {
             fastcgi_pass 127.0.0.1:$FCGI_PORT;
             include /etc/nginx/fastcgi_params;

@@ -863,7 +863,7 @@ Partial Public Class admin_systemsettings_default
         ShowImages()
         ' A password box renders no value of its own; the value attribute keeps what it holds.
         For Each box As WebControls.TextBox In SettingControls().OfType(Of WebControls.TextBox)()
-            If box.TextMode = WebControls.TextBoxMode.Password Then box.Attributes("value") = box.Text
+            If box.TextMode = WebControls.TextBoxMode.Password Then box.Attributes("value") = box.Text Else box.Attributes.Remove("value")
         Next
     End Sub
 
@@ -1047,7 +1047,7 @@ Partial Public Class admin_systemsettings_default
         For i As Integer = 0 To images.Length - 1
             Dim fileName As String = images(i).Item2.Text
             images(i).Item1.Src = If(String.IsNullOrEmpty(fileName), defaults(i), folders(i) & fileName)
-            images(i).Item1.Style("display") = If(images(i).Item1.Src = "", "none", "")
+            If images(i).Item1.Src = "" Then images(i).Item1.Style("display") = "none" Else images(i).Item1.Style.Remove("display")
         Next
     End Sub
 
@@ -1056,9 +1056,9 @@ Partial Public Class admin_systemsettings_default
         If [Enum].TryParse(palette.SelectedValue, preset) Then picker.Preset = preset
     End Sub
 
-    ''' <summary>Adds a plain message at the top of the page.</summary>
+    ''' <summary>Adds a plain message to the page (last in the panel, so that the view state of the controls before it keeps its places).</summary>
     Private Sub ShowMessage(text As String)
-        MainPanel.Controls.AddAt(0, New LiteralControl("<div class=""statusMessage"">" & HttpUtility.HtmlEncode(text) & "</div>"))
+        MainPanel.Controls.Add(New LiteralControl("<div class=""statusMessage"">" & HttpUtility.HtmlEncode(text) & "</div>"))
     End Sub
 
     Protected Sub SaveButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
@@ -1080,5 +1080,114 @@ Partial Public Class admin_systemsettings_default
         ShowSettings(LoadStore())
         Return True
     End Function
+
+#Region "Server actions"
+
+    ''' <summary>Each Generate New Key button puts a new random key into its box; Save stores it.</summary>
+    Protected Sub GenerateKeyButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles GenerateNewKeyButton.Click,
+            GenerateNewHostsKeyButton.Click, GenerateNewPGKeyButton.Click, GenerateNewReportingAPIKeyButton.Click, GenerateNewSelfDestructKeyButton.Click
+        Dim boxes As New Dictionary(Of Object, WebControls.TextBox) From {
+            {GenerateNewKeyButton, APIKey}, {GenerateNewHostsKeyButton, HostsAPIKey}, {GenerateNewPGKeyButton, PasswordGeneratorAPIKey},
+            {GenerateNewReportingAPIKeyButton, ReportingAPIKey}, {GenerateNewSelfDestructKeyButton, SelfDestructEncryptionKey}}
+        Dim bytes(15) As Byte
+        Using random As Security.Cryptography.RandomNumberGenerator = Security.Cryptography.RandomNumberGenerator.Create()
+            random.GetBytes(bytes)
+        End Using
+        boxes(sender).Text = String.Concat(bytes.Select(Function(b) b.ToString("x2")))
+    End Sub
+
+    ''' <summary>The eye buttons switch a secret between hidden and shown; the box keeps its value either way.</summary>
+    Protected Sub VisibilityButton_Click(ByVal sender As Object, ByVal e As ImageClickEventArgs) Handles ToggleDuoSecretKeyButton.Click, VisibilityButton.Click
+        Dim box As WebControls.TextBox = If(sender Is VisibilityButton, ProxyPassword, DuoSecretKey)
+        box.TextMode = If(box.TextMode = WebControls.TextBoxMode.Password, WebControls.TextBoxMode.SingleLine, WebControls.TextBoxMode.Password)
+    End Sub
+
+    Protected Sub SyslogFormatButton_Click(ByVal sender As Object, ByVal e As ImageClickEventArgs) Handles SyslogFormatButton.Click
+        Try
+            SysLogDateExample.Text = HttpUtility.HtmlEncode(DateTime.Now.ToString(SyslogDateFormat.Text))
+        Catch ex As FormatException
+            SysLogDateExample.Text = "The date format is not valid."
+        End Try
+    End Sub
+
+    ''' <summary>Sends a test email with the Email tab's values as they stand, to the sender's own address.</summary>
+    Protected Sub TestButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TestButton.Click
+        If EmailServer.Text.Trim() = "" Then
+            ShowMessage("The test email was not sent: please specify the Email Server.")
+            Return
+        End If
+        Dim port As Integer
+        If Not Integer.TryParse(PortNumber.Text, port) Then port = 25
+        Try
+            Using client As New Net.Mail.SmtpClient(EmailServer.Text.Trim(), port)
+                client.EnableSsl = MailTLS.SelectedValue = Boolean.TrueString
+                If UseMailboxtoSend.SelectedValue = Boolean.TrueString Then
+                    client.Credentials = New Net.NetworkCredential(UserName.Text, Password.Text, DomainName.Text)
+                End If
+                client.Send(New Net.Mail.MailMessage(MB_SMTPAddress.Text, MB_SMTPAddress.Text, "Test Email",
+                    "This test email was sent from the System Settings page to check the email settings."))
+            End Using
+            ShowMessage("The test email was sent to " & MB_SMTPAddress.Text & ".")
+        Catch ex As Exception When TypeOf ex Is Net.Mail.SmtpException OrElse TypeOf ex Is FormatException OrElse
+                                   TypeOf ex Is ArgumentException OrElse TypeOf ex Is InvalidOperationException
+            Dim reason As String = ex.Message
+            If ex.InnerException IsNot Nothing Then reason &= " " & ex.InnerException.Message
+            ShowMessage("The test email could not be sent: " & reason)
+        End Try
+    End Sub
+
+    Protected Sub SelfDestructManualButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SelfDestructManualButton.Click
+        SendDownload("~/App_Data/Downloads/SelfDestructInstallationInstructions.txt")
+    End Sub
+
+    Protected Sub DownloadSelfDestructButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles DownloadSelfDestructButton.Click
+        SendDownload("~/App_Data/Downloads/SelfDestructSiteInstaller.txt")
+    End Sub
+
+    Private Sub SendDownload(virtualPath As String)
+        Response.Clear()
+        Response.ContentType = "application/octet-stream"
+        Response.AddHeader("Content-Disposition", "attachment; filename=" & IO.Path.GetFileName(virtualPath))
+        Response.TransmitFile(Server.MapPath(virtualPath))
+        Response.End()
+    End Sub
+
+#End Region
+
+#Region "Branding"
+
+    ''' <summary>
+    ''' The script's requests after an upload or a cleared background. The images follow their boxes when the
+    ''' page renders; a file that is not an image is refused, and its logo goes back to what is stored.
+    ''' </summary>
+    Protected Sub RadAjaxManager1_AjaxRequest(ByVal sender As Object, ByVal e As AjaxRequestEventArgs) Handles RadAjaxManager1.AjaxRequest
+        Dim uploads As RadAsyncUpload() = {AsyncUpload1, AsyncUpload2, AsyncUpload3, AsyncUpload4}
+        Dim images = ImageSettings
+        For i As Integer = 0 To uploads.Length - 1
+            If uploads(i).InvalidFiles.Count = 0 Then Continue For
+            ShowMessage(uploads(i).InvalidFiles(0).GetName() & " was refused: only image files (" &
+                        String.Join(", ", uploads(i).AllowedFileExtensions) & ") can be used.")
+            images(i).Item2.Text = StoredValue(LoadStore(), images(i).Item1.ID)
+            images(i).Item3.Text = ""
+        Next
+    End Sub
+
+    Protected Sub RestoreLogoButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RestoreLogoButton.Click,
+            RestoreDialogLogoButton.Click, RestoreMobileLogoButton.Click
+        Dim image = ImageSettings({RestoreLogoButton, RestoreDialogLogoButton, RestoreMobileLogoButton}.ToList().IndexOf(DirectCast(sender, RadButton)))
+        image.Item2.Text = ""
+        image.Item3.Text = Boolean.TrueString
+    End Sub
+
+    Protected Sub ColorPalette_SelectedIndexChanged(ByVal sender As Object, ByVal e As RadComboBoxSelectedIndexChangedEventArgs) Handles BaseColorPalette.SelectedIndexChanged,
+            BackgroundColorPalette.SelectedIndexChanged
+        If sender Is BaseColorPalette Then ShowPalette(BaseColorPalette, BasePalettePreview) Else ShowPalette(BackgroundColorPalette, BackgroundPalettePreview)
+    End Sub
+
+    Protected Sub PreventPersonalGenerator_SelectedIndexChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PreventPersonalGenerator.SelectedIndexChanged
+        FillGenerators(LoadStore())
+    End Sub
+
+#End Region
 
 End Class

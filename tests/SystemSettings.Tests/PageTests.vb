@@ -1,6 +1,6 @@
-<Assembly: Xunit.CollectionBehavior(DisableTestParallelization:=True)>
-
 Imports Xunit
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 Public Class PageTests
 

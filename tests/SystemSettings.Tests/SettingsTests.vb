@@ -1,27 +1,9 @@
 Imports System.IO
 Imports Xunit
 
-''' <summary>Load and save through the served page; each test puts the store back as it found it.</summary>
-<Collection("Store")>
+''' <summary>Load and save through the served page.</summary>
 Public Class SettingsTests
-    Implements IDisposable
-
-    Private Shared ReadOnly StoreFile As String = Path.Combine(AppContext.BaseDirectory, "..", "..", "..", "..", "..", "site", "App_Data", "SystemSettings.xml")
-    Private ReadOnly _saved As String = File.ReadAllText(StoreFile)
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        File.WriteAllText(StoreFile, _saved)
-    End Sub
-
-    ''' <summary>Gives every empty or zero number box a value that the page's validators take.</summary>
-    Private Shared Function FillRequired(page As PageClient) As PageClient
-        For Each box In page.Document.QuerySelectorAll("#form1 input[type=text]")
-            Dim name As String = box.GetAttribute("name")
-            If name.StartsWith("Hidden") OrElse name.EndsWith("Changed") OrElse name = "BrandingImageIndex" Then Continue For
-            If page.Value(name) = "" OrElse page.Value(name) = "0" Then page.SetValue(name, "5")
-        Next
-        Return page
-    End Function
+    Inherits StoreTestBase
 
     <Fact>
     Public Sub SavedSettingsShowWhenThePageOpensAnew()
@@ -56,7 +38,7 @@ Public Class SettingsTests
         Dim summary As String = page.ById("ValidationSummary1").TextContent
         Assert.Contains("Inactivity Time Out is a required field", summary)
         Assert.Null(page.Document.QuerySelector(".statusMessage"))
-        Assert.Equal(_saved, File.ReadAllText(StoreFile))
+        Assert.Equal(SavedStore, File.ReadAllText(StoreFile))
     End Sub
 
     <Fact>
