@@ -895,8 +895,14 @@ Partial Public Class admin_systemsettings_default
         setting.Value = If(value, "")
     End Sub
 
-    ''' <summary>Every control that shows a setting, in page order: lists, combos, text boxes, editors and pickers.</summary>
+    Private _settingControls As List(Of Control)
+
+    ''' <summary>
+    ''' Every control that shows a setting, in page order: lists, combos, text boxes, editors and pickers.
+    ''' The control tree is built before any caller runs, so one walk serves the whole request.
+    ''' </summary>
     Private Function SettingControls() As List(Of Control)
+        If _settingControls IsNot Nothing Then Return _settingControls
         Dim found As New List(Of Control)
         Dim pending As New Stack(Of Control)
         pending.Push(Form)
@@ -911,6 +917,7 @@ Partial Public Class admin_systemsettings_default
                 pending.Push(current.Controls(i))
             Next
         End While
+        _settingControls = found
         Return found
     End Function
 
@@ -1007,8 +1014,7 @@ Partial Public Class admin_systemsettings_default
         ShowPalette(BackgroundColorPalette, BackgroundPalettePreview)
     End Sub
 
-    Private Sub SaveSettings()
-        Dim store As XDocument = LoadStore()
+    Private Sub SaveSettings(store As XDocument)
         For Each control As Control In SettingControls()
             StoreValue(store, control.ID, ValueOf(control))
         Next
@@ -1076,8 +1082,9 @@ Partial Public Class admin_systemsettings_default
         ' The summary's message box exists only in the browser; a refusal on the server lists the messages in the page.
         ValidationSummary1.ShowSummary = Not IsValid
         If Not IsValid Then Return False
-        SaveSettings()
-        ShowSettings(LoadStore())
+        Dim store As XDocument = LoadStore()
+        SaveSettings(store)
+        ShowSettings(store)
         Return True
     End Function
 
@@ -1174,7 +1181,7 @@ Partial Public Class admin_systemsettings_default
 
     Protected Sub RestoreLogoButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RestoreLogoButton.Click,
             RestoreDialogLogoButton.Click, RestoreMobileLogoButton.Click
-        Dim image = ImageSettings({RestoreLogoButton, RestoreDialogLogoButton, RestoreMobileLogoButton}.ToList().IndexOf(DirectCast(sender, RadButton)))
+        Dim image = ImageSettings(Array.IndexOf({RestoreLogoButton, RestoreDialogLogoButton, RestoreMobileLogoButton}, sender))
         image.Item2.Text = ""
         image.Item3.Text = Boolean.TrueString
     End Sub
