@@ -184,7 +184,7 @@ Namespace Telerik.Web.UI
 
         Protected Overrides Sub Render(writer As HtmlTextWriter)
             MyBase.Render(writer)
-            RenderClientObject(writer, "get_text: function () { return '" & HttpUtility.JavaScriptStringEncode(Text) & "'; }")
+            RenderClientObject(writer, "")
         End Sub
 
         Public Sub RaisePostBackEvent(eventArgument As String) Implements IPostBackEventHandler.RaisePostBackEvent

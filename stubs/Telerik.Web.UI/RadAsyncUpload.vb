@@ -1,7 +1,7 @@
 ' STAND-IN for Telerik's RadAsyncUpload (see Core.vb): a file input. Choosing a file calls the page's
 ' OnClientFileSelected, then OnClientFileUploaded (or OnClientFileUploadFailed for a file type that is not
 ' allowed); the file itself travels with the next postback of the form, when an allowed file is saved into
-' TargetFolder and listed in UploadedFiles.
+' TargetFolder.
 Imports System.Collections.Generic
 Imports System.IO
 
@@ -19,24 +19,8 @@ Namespace Telerik.Web.UI
             _posted = posted
         End Sub
 
-        Public ReadOnly Property FileName As String
-            Get
-                Return _posted.FileName
-            End Get
-        End Property
-
-        Public ReadOnly Property ContentLength As Integer
-            Get
-                Return _posted.ContentLength
-            End Get
-        End Property
-
         Public Function GetName() As String
             Return Path.GetFileName(_posted.FileName.Replace("\"c, "/"c))
-        End Function
-
-        Public Function GetExtension() As String
-            Return Path.GetExtension(GetName())
         End Function
 
         Public Sub SaveAs(fileName As String)
@@ -57,12 +41,10 @@ Namespace Telerik.Web.UI
         Public Property OnClientFileUploadRemoved As String
         Public ReadOnly Property Localization As New AsyncUploadStrings()
 
-        ''' <summary>The allowed files of this postback (saved in TargetFolder when one is set).</summary>
-        Public ReadOnly Property UploadedFiles As New List(Of UploadedFile)
         ''' <summary>The files of this postback that were refused for their type.</summary>
         Public ReadOnly Property InvalidFiles As New List(Of UploadedFile)
 
-        Public Function IsAllowed(fileName As String) As Boolean
+        Private Function IsAllowed(fileName As String) As Boolean
             If AllowedFileExtensions.Length = 0 Then Return True
             Return Array.Exists(AllowedFileExtensions, Function(ext) String.Equals(ext, Path.GetExtension(fileName), StringComparison.OrdinalIgnoreCase))
         End Function
@@ -125,7 +107,6 @@ Namespace Telerik.Web.UI
                 Directory.CreateDirectory(folder)
                 file.SaveAs(Path.Combine(folder, file.GetName()))
             End If
-            UploadedFiles.Add(file)
         End Sub
     End Class
 

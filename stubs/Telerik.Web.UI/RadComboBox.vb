@@ -25,36 +25,10 @@ Namespace Telerik.Web.UI
         Public Property Value As String = ""
         Public Property ToolTip As String
         Public Property ImageUrl As String
-        Friend Property Owner As RadComboBox
-
-        Public Property Selected As Boolean
-            Get
-                Return Owner IsNot Nothing AndAlso Owner.SelectedItem Is Me
-            End Get
-            Set(value As Boolean)
-                If Owner Is Nothing Then Return
-                If value Then
-                    Owner.SelectedIndex = Owner.Items.IndexOf(Me)
-                ElseIf Selected Then
-                    Owner.SelectedIndex = -1
-                End If
-            End Set
-        End Property
     End Class
 
     Public Class RadComboBoxItemCollection
         Inherits System.Collections.ObjectModel.Collection(Of RadComboBoxItem)
-
-        Private ReadOnly _owner As RadComboBox
-
-        Public Sub New(owner As RadComboBox)
-            _owner = owner
-        End Sub
-
-        Protected Overrides Sub InsertItem(index As Integer, item As RadComboBoxItem)
-            item.Owner = _owner
-            MyBase.InsertItem(index, item)
-        End Sub
 
         Public Function FindItemByValue(value As String) As RadComboBoxItem
             For Each item As RadComboBoxItem In Me
@@ -91,7 +65,7 @@ Namespace Telerik.Web.UI
 
         Public ReadOnly Property Items As RadComboBoxItemCollection
             Get
-                If _items Is Nothing Then _items = New RadComboBoxItemCollection(Me)
+                If _items Is Nothing Then _items = New RadComboBoxItemCollection()
                 Return _items
             End Get
         End Property
@@ -141,10 +115,6 @@ Namespace Telerik.Web.UI
                 Return If(SelectedItem Is Nothing, "", SelectedItem.Text)
             End Get
         End Property
-
-        Public Function FindItemByValue(value As String) As RadComboBoxItem
-            Return Items.FindItemByValue(value)
-        End Function
 
         Protected Overrides Sub TrackViewState()
             _markupItemCount = Items.Count
@@ -204,13 +174,6 @@ Namespace Telerik.Web.UI
                 writer.WriteEncodedText(item.Text)
                 writer.RenderEndTag()
             Next
-        End Sub
-
-        Protected Overrides Sub Render(writer As HtmlTextWriter)
-            MyBase.Render(writer)
-            RenderClientObject(writer, "get_value: function () { return this.get_element().value; }, " &
-                "set_value: function (v) { this.get_element().value = v; }, " &
-                "get_text: function () { var e = this.get_element(); return e.selectedIndex < 0 ? '' : e.options[e.selectedIndex].text; }")
         End Sub
 
         Public Function LoadPostData(postDataKey As String, postCollection As NameValueCollection) As Boolean Implements IPostBackDataHandler.LoadPostData
