@@ -24,7 +24,7 @@ Public Class BrandingTests
         page.AttachFile("AsyncUpload1", UploadName, Png).SetValue("HiddenTitleLogoFileName", UploadName).SetValue("TitleLogoChanged", "True")
         page.PostBack("RadAjaxManager1", "TitleLogo")
         Assert.EndsWith("images/logos/" & UploadName, LogoSource(page))
-        FillRequired(page).PostBack("SaveButton")
+        page.PostBack("SaveButton")
         Assert.EndsWith("images/logos/" & UploadName, LogoSource(New PageClient().Open()))
 
         page.PostBack("RestoreLogoButton")
@@ -46,7 +46,7 @@ Public Class BrandingTests
 
     <Fact>
     Public Sub ClearedBackgroundIsStoredAsNone()
-        Dim page As PageClient = FillRequired(New PageClient().Open())
+        Dim page As PageClient = New PageClient().Open()
         page.SetValue("HiddenBackgroundFileName", "background.png").SetValue("BackgroundImageChanged", "True").PostBack("SaveButton")
         Assert.EndsWith("logos/background.png", New PageClient().Open().ById("LoginScreenBackground").GetAttribute("src"))
         page.SetValue("HiddenBackgroundFileName", "").SetValue("BackgroundImageChanged", "True").PostBack("RadAjaxManager1", "Background")
@@ -57,7 +57,7 @@ Public Class BrandingTests
 
     <Fact>
     Public Sub ChosenPaletteAndColourAreKept()
-        Dim page As PageClient = FillRequired(New PageClient().Open())
+        Dim page As PageClient = New PageClient().Open()
         Dim before As String = page.ById("BasePalettePreview").InnerHtml
         page.SetValue("BaseColorPalette", "Civic").PostBack("BaseColorPalette")
         Assert.NotEqual(before, page.ById("BasePalettePreview").InnerHtml)
@@ -73,7 +73,7 @@ Public Class BrandingTests
 
     <Fact>
     Public Sub PickedGalleryImageOpensSelected()
-        Dim page As PageClient = FillRequired(New PageClient().Open())
+        Dim page As PageClient = New PageClient().Open()
         page.SetValue("BrandingImageIndex", "2").PostBack("SaveButton")
         Dim fresh As PageClient = New PageClient().Open()
         Assert.Equal("2", fresh.Value("BrandingImageIndex"))

@@ -8,6 +8,7 @@ Imports Xunit
 ''' (the page's string resource), the files it links and the stand-in controls' client objects.
 ''' </summary>
 Public Class BrowserTests
+    Inherits StoreTestBase
 
     <Fact>
     Public Sub PageScriptRunsWithoutErrorsAndDrivesTheForm()
@@ -41,6 +42,20 @@ Public Class BrowserTests
                 "onFileUploaded3 onFileUploaded4 OnFileUploadRemoved1 OnFileUploadRemoved2 OnFileUploadRemoved3 OnFileUploadRemoved4 " &
                 "restoreButton1Pressed restoreButton2Pressed restoreButton3Pressed clearBackgrounButtonPressed imageNavigate setRadVal"
             Assert.Equal("", CStr(run("return arguments[0].split(' ').filter(function (n) { return typeof window[n] !== 'function'; }).join(' ');", New Object() {handlers})))
+
+            ' As the site ships, the page passes its own validation: a new key and Save go through at once, with no message box.
+            ' (A postback from script is not waited for: the check polls until the new page answers it.)
+            Dim waitFor = Function(expression As String)
+                              For i As Integer = 1 To 50
+                                  If CBool(eval(expression)) Then Exit For
+                                  Threading.Thread.Sleep(200)
+                              Next
+                              Return eval(expression)
+                          End Function
+            click("GenerateNewKeyButton")
+            Assert.Equal(True, waitFor("/^[0-9a-f]{32}$/.test($('#APIKey').val())"))
+            click("SaveButton")
+            Assert.Equal(True, waitFor("/saved/.test($('.statusMessage').text())"))
 
             ' Mobile access No: the default permission is set to No and disabled; Yes enables it again.
             click("MobileAccessEnabled_1")

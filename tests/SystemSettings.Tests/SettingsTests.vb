@@ -7,7 +7,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub SavedSettingsShowWhenThePageOpensAnew()
-        Dim page As PageClient = FillRequired(New PageClient().Open())
+        Dim page As PageClient = New PageClient().Open()
         page.SetValue("ADSyncAutoAddUsers", "True") _
             .SetChecked("CreatePLParentAccess", 1) _
             .SetValue("MobileAuthenticationOption", "19") _
@@ -31,7 +31,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub InvalidValuesAreRefusedAndNothingIsStored()
-        Dim page As PageClient = FillRequired(New PageClient().Open())
+        Dim page As PageClient = New PageClient().Open()
         page.SetValue("InactivityTimeout", "").SetValue("BruteForceAttempts", "abc").SetValue("ADSyncAutoAddUsers", "True")
         page.PostBack("SaveButton")
 
@@ -43,7 +43,7 @@ Public Class SettingsTests
 
     <Fact>
     Public Sub SaveAndCloseStoresAndLeavesThePage()
-        Dim page As PageClient = FillRequired(New PageClient().Open())
+        Dim page As PageClient = New PageClient().Open()
         page.SetValue("SecurityGroupSyncPause", "3").PostBack("SaveCloseButton")
         Assert.Equal(Net.HttpStatusCode.Redirect, page.LastResponse.StatusCode)
         Assert.EndsWith("/admin/", page.LastResponse.Headers.Location.ToString())
