@@ -1053,7 +1053,8 @@ Partial Public Class admin_systemsettings_default
         For i As Integer = 0 To images.Length - 1
             Dim fileName As String = images(i).Item2.Text
             images(i).Item1.Src = If(String.IsNullOrEmpty(fileName), defaults(i), folders(i) & fileName)
-            If images(i).Item1.Src = "" Then images(i).Item1.Style("display") = "none" Else images(i).Item1.Style.Remove("display")
+            ' Mono's Style.Remove leaves the style attribute that view state brought back, so the display is always set.
+            images(i).Item1.Style("display") = If(images(i).Item1.Src = "", "none", "inline")
         Next
     End Sub
 

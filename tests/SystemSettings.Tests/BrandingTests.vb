@@ -6,12 +6,14 @@ Public Class BrandingTests
     Inherits StoreTestBase
 
     Private Const UploadName As String = "test-title-logo.png"
+    Private Const BackgroundName As String = "test-background.png"
     ' A 1 x 1 PNG.
     Private Shared ReadOnly Png As Byte() = Convert.FromBase64String("iVBORw0KGgoAAAANSUhEUgAAAAEAAAABCAYAAAAfFcSJAAAADUlEQVR42mP8z8DwHwAFBQIAX8jx0gAAAABJRU5ErkJggg==")
 
     Public Overrides Sub Dispose()
         MyBase.Dispose()
         File.Delete(Path.Combine(SiteFolder, "images", "logos", UploadName))
+        File.Delete(Path.Combine(SiteFolder, "images", "logos", BackgroundName))
     End Sub
 
     Private Shared Function LogoSource(page As PageClient) As String
@@ -44,13 +46,24 @@ Public Class BrandingTests
         Assert.False(File.Exists(Path.Combine(SiteFolder, "images", "logos", "notes.txt")))
     End Sub
 
+    Private Shared Function BackgroundHidden(page As PageClient) As Boolean
+        Return page.ById("LoginScreenBackground").GetAttribute("style").Replace(" ", "").Contains("display:none")
+    End Function
+
     <Fact>
-    Public Sub ClearedBackgroundIsStoredAsNone()
+    Public Sub UploadedBackgroundShowsAtOnceAndClearHidesIt()
         Dim page As PageClient = New PageClient().Open()
-        page.SetValue("HiddenBackgroundFileName", "background.png").SetValue("BackgroundImageChanged", "True").PostBack("SaveButton")
-        Assert.EndsWith("logos/background.png", New PageClient().Open().ById("LoginScreenBackground").GetAttribute("src"))
+        Assert.True(BackgroundHidden(page))
+        page.AttachFile("AsyncUpload4", BackgroundName, Png).SetValue("HiddenBackgroundFileName", BackgroundName).SetValue("BackgroundImageChanged", "True")
+        page.PostBack("RadAjaxManager1", "Background")
+        Assert.EndsWith("images/logos/" & BackgroundName, page.ById("LoginScreenBackground").GetAttribute("src"))
+        Assert.False(BackgroundHidden(page))
+        page.PostBack("SaveButton")
+        Assert.EndsWith("logos/" & BackgroundName, New PageClient().Open().ById("LoginScreenBackground").GetAttribute("src"))
+
         page.SetValue("HiddenBackgroundFileName", "").SetValue("BackgroundImageChanged", "True").PostBack("RadAjaxManager1", "Background")
         Assert.Null(page.ById("LoginScreenBackground").GetAttribute("src"))
+        Assert.True(BackgroundHidden(page))
         page.PostBack("SaveButton")
         Assert.Null(New PageClient().Open().ById("LoginScreenBackground").GetAttribute("src"))
     End Sub
