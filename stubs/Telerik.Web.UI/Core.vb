@@ -20,9 +20,15 @@ Namespace Telerik.Web.UI
         Native
     End Enum
 
-    ''' <summary>Base of the stand-in controls: a WebControl with a skin name.</summary>
+    ''' <summary>Base of the stand-in controls: a WebControl with a skin name, rendered as a div unless it says otherwise.</summary>
     Public Class RadWebControl
         Inherits WebControl
+
+        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
+            Get
+                Return HtmlTextWriterTag.Div
+            End Get
+        End Property
 
         Public Property Skin As String
             Get
@@ -78,12 +84,6 @@ Namespace Telerik.Web.UI
     ''' <summary>An AJAX panel is a plain div here; its contents post back with the page.</summary>
     Public Class RadAjaxPanel
         Inherits RadWebControl
-
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
     End Class
 
     Public Class AjaxUpdatedControl

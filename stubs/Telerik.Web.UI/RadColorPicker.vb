@@ -92,12 +92,6 @@ Namespace Telerik.Web.UI
             Return If(color.IsEmpty, "", "#" & color.R.ToString("x2") & color.G.ToString("x2") & color.B.ToString("x2"))
         End Function
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             Dim field As String = "document.getElementById('" & ClientID & "_value')"
             writer.AddAttribute(HtmlTextWriterAttribute.Type, "hidden")

@@ -45,12 +45,6 @@ Namespace Telerik.Web.UI
             Return Array.ConvertAll(names, Function(n) VirtualPathUtility.AppendTrailingSlash(ImagesFolderPath) & n)
         End Function
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
         Protected Overrides Sub RenderContents(writer As HtmlTextWriter)
             Dim urls As String() = ImageUrls()
             For i As Integer = 0 To urls.Length - 1

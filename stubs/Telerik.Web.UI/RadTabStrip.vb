@@ -38,12 +38,6 @@ Namespace Telerik.Web.UI
             End Set
         End Property
 
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
-
         Protected Overrides Sub AddAttributesToRender(writer As HtmlTextWriter)
             writer.AddAttribute(HtmlTextWriterAttribute.Class, "RadTabStrip")
             MyBase.AddAttributesToRender(writer)
@@ -99,12 +93,6 @@ Namespace Telerik.Web.UI
                 Return views
             End Get
         End Property
-
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
-            End Get
-        End Property
     End Class
 
     Public Class RadPageView
@@ -114,12 +102,6 @@ Namespace Telerik.Web.UI
             Get
                 Dim multiPage As RadMultiPage = TryCast(Parent, RadMultiPage)
                 Return multiPage Is Nothing OrElse multiPage.PageViews.IndexOf(Me) = multiPage.SelectedIndex
-            End Get
-        End Property
-
-        Protected Overrides ReadOnly Property TagKey As HtmlTextWriterTag
-            Get
-                Return HtmlTextWriterTag.Div
             End Get
         End Property
 
