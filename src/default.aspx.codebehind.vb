@@ -881,13 +881,17 @@ Partial Public Class admin_systemsettings_default
         Return XDocument.Load(Server.MapPath(StorePath))
     End Function
 
+    Private Shared Function FindSetting(store As XDocument, name As String) As XElement
+        Return store.Root.Elements("Setting").FirstOrDefault(Function(x) CStr(x.Attribute("name")) = name)
+    End Function
+
     Private Shared Function StoredValue(store As XDocument, name As String) As String
-        Dim setting As XElement = store.Root.Elements("Setting").FirstOrDefault(Function(x) CStr(x.Attribute("name")) = name)
+        Dim setting As XElement = FindSetting(store, name)
         Return If(setting Is Nothing, Nothing, setting.Value)
     End Function
 
     Private Shared Sub StoreValue(store As XDocument, name As String, value As String)
-        Dim setting As XElement = store.Root.Elements("Setting").FirstOrDefault(Function(x) CStr(x.Attribute("name")) = name)
+        Dim setting As XElement = FindSetting(store, name)
         If setting Is Nothing Then
             setting = New XElement("Setting", New XAttribute("name", name))
             store.Root.Add(setting)
