@@ -396,7 +396,7 @@ Namespace ASP
             Dim item As New RadComboBoxItem()
             item.ApplyStyleSheetSkin(Me)
             item.Text = "3.5 MB"
-            item.Value = "3548"
+            item.Value = "3584"
             Dim traceData(4) As Object
             traceData(0) = item
             traceData(1) = Nothing
