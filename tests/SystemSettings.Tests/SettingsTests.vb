@@ -15,6 +15,8 @@ Public Class SettingsTests
             .SetValue("AllowedIPRanges", "10.0.0.1-10.0.0.9" & vbLf & "127.0.0.1") _
             .SetValue("HiddenUsageTrackingCode", "Write-Host 'tracked'") _
             .SetValue("ProxyPassword", "s3cret")
+        Dim threeAndAHalfMegabytes = page.Document.QuerySelectorAll("#MaxReportSize option").First(Function(o) o.TextContent.Trim() = "3.5 MB")
+        page.SetValue("MaxReportSize", threeAndAHalfMegabytes.GetAttribute("value"))
         page.PostBack("SaveButton")
         Assert.Contains("saved", page.Document.QuerySelector(".statusMessage")?.TextContent)
 
@@ -27,6 +29,7 @@ Public Class SettingsTests
         Assert.Equal("10.0.0.1-10.0.0.9" & vbLf & "127.0.0.1", fresh.Value("AllowedIPRanges").Replace(vbCr, ""))
         Assert.Equal("Write-Host 'tracked'", fresh.Value("HiddenUsageTrackingCode"))
         Assert.Equal("s3cret", fresh.Value("ProxyPassword"))
+        Assert.Contains("<Setting name=""MaxReportSize"">3584</Setting>", File.ReadAllText(StoreFile))
     End Sub
 
     <Fact>
